@@ -1,6 +1,6 @@
 Public Class MazeTests
 
-    ' Starts the program as Global.My.MyApplication does and shows its main form.
+    ' Starts the program as My.MyApplication does and shows its main form.
     Private Shared Function StartForm() As MouseMazeDemo.Form1
         Dim app As New Global.My.MyApplication()
         GetType(Global.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
